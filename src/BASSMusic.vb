@@ -35,19 +35,14 @@ Public Enum BASSMusic As Integer
 
     BASS_MUSIC_POSRESET = 256
     ''' <summary>
-    ''' Each of these is a single bit, so they combine with Or alongside the other flags without
-    ''' overlap; 4096 is left unassigned between STOPBACK and CALCLE.
+    ''' Surround sound
     ''' </summary>
     BASS_MUSIC_SURROUND = 512
     ''' <summary>
-    ''' This is a separate bit from BASS_MUSIC_SURROUND, so setting both gives 1536 rather than
-    ''' a distinct mode value.
+    ''' Surround sound (mode 2)
     ''' </summary>
     BASS_MUSIC_SURROUND2 = 1024
     BASS_MUSIC_STOPBACK = 2048
-    ''' <summary>
-    ''' At 8192 this stays a power of two, like every value in this enum.
-    ''' </summary>
     BASS_MUSIC_CALCLE = 8192
     ''' <summary>
     ''' No interpolation - should reduce cpu a bit

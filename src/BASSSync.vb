@@ -7,8 +7,7 @@ Public Enum BASSSync As Integer
     ''' </summary>
     BASS_SYNC_POS = 0
     ''' <summary>
-    ''' Sync types 0 to 3 are plain values, not bits: MUSICINST Or END gives 3, which is
-    ''' MUSICFX.
+    ''' Sync when an instrument is played
     ''' </summary>
     BASS_SYNC_MUSICINST = 1
     ''' <summary>
